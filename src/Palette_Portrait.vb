@@ -1,0 +1,14 @@
+Partial Public Class Palette_Portrait
+
+    ''' <summary>
+    ''' Sixteen two-byte swatches span &amp;H20 bytes, the step between list offsets.
+    ''' </summary>
+    Public Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+End Class
