@@ -2,7 +2,7 @@ Imports System.Drawing.Imaging
 
 Public Class Sprite_Battlers
     Private Sub Sprite_Battlers_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Dim filepath As String = "C:\Users\DorleLor\Documents\Visual Studio 2017\Projects\Decompressor Infused\Decompressor Infused\bin\Debug\Input\Goku.png"
+        Dim filepath As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Goku.png")
         Dim src As New Bitmap(filepath)
         Dim pal(9) As ColorPalette
         pal(0) = src.Palette
