@@ -24,11 +24,6 @@ Namespace HexTools
         Public Property Input As InputType
         Public Property OvertypeMode As Boolean
 
-        Protected Overrides Sub OnCreateControl()
-            MyBase.OnCreateControl()
-            If MaxLengthLabel AndAlso LengthLabel.Parent Is Nothing Then Parent.Controls.Add(LengthLabel)
-        End Sub
-
         Public Sub ReadImage() Implements IHexControl.ReadImage
             Reading = True
             Dim offset = Hex.ControlOffset(Me, HexOffset)
@@ -76,6 +71,7 @@ Namespace HexTools
         End Sub
 
         Private Sub ShowLength()
+            If MaxLengthLabel AndAlso LengthLabel.Parent Is Nothing Then Parent.Controls.Add(LengthLabel)
             LengthLabel.Text = If(FontTableUsesGlobal, Hex.Encode(Text).Count, 0) & "/" & Room
         End Sub
     End Class
