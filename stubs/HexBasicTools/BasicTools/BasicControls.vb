@@ -17,6 +17,11 @@ Namespace BasicTools.BasicControls
             End Set
         End Property
 
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            If _listBox?.SelectedIndex >= 0 Then ShowSelected(Me, EventArgs.Empty)
+        End Sub
+
         Private Sub ShowSelected(sender As Object, e As EventArgs)
             Text = If(_listBox.SelectedItem?.ToString(), "")
         End Sub
