@@ -18,9 +18,18 @@ Friend NotInheritable Class Harness
         Window.OpenImage(ImagePath)
     End Sub
 
-    Public Function Page(Of T As Control)() As T
-        Return Window.Tabs.TabPages.Cast(Of TabPage)().Select(Function(tab) tab.Controls(0)).OfType(Of T)().Single()
+    Public Function Page(pageType As Type) As Control
+        Return Window.Tabs.TabPages.Cast(Of TabPage)().Select(Function(tab) tab.Controls(0)).Single(Function(c) c.GetType() Is pageType)
     End Function
+
+    Public Function Page(Of T As Control)() As T
+        Return CType(Page(GetType(T)), T)
+    End Function
+
+    ''' <summary>Calls a control's protected On... method, as a user's key or click does.</summary>
+    Public Shared Sub Raise(c As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
 
     ''' <summary>File > Save, then the bytes on disk.</summary>
     Public Function Saved() As Byte()

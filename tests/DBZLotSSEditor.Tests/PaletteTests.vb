@@ -17,10 +17,6 @@ Public Class PaletteTests
             OrderBy(Function(s) Hex.ParseOffset(s.HexOffset)).ToArray()
     End Function
 
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Swatch 0 is white, swatch 1 red, read little-endian at offset.</summary>
     Private Shared Sub PutPalette(h As Harness, offset As Integer)
         h.Image(offset) = &HFF
@@ -36,13 +32,13 @@ Public Class PaletteTests
         Using h As New Harness()
             PutPalette(h, offset)
             h.Open()
-            Dim page = h.Window.Tabs.TabPages.Cast(Of TabPage)().Select(Function(tab) tab.Controls(0)).Single(Function(c) c.GetType() Is pageType)
+            Dim page = h.Page(pageType)
             CType(page.Controls.Find("HexListBox1", True)(0), ListBox).SelectedIndex = 1
             Dim swatch = Swatches(page)
             Assert.Equal(16, swatch.Length)
             Assert.Equal({Color.FromArgb(248, 248, 248), Color.FromArgb(248, 0, 0)}, swatch.Take(2).Select(Function(s) s.BackColor))
             swatch(15).Editor = New Picks()
-            Click(swatch(15))
+            Harness.Raise(swatch(15), "OnClick", EventArgs.Empty)
             Assert.Equal(New Byte() {&H41, &HC}, h.Saved().Skip(offset + &H1E).Take(2))
         End Using
     End Sub
@@ -60,7 +56,7 @@ Public Class PaletteTests
             Dim swatch = Swatches(page)
             Assert.Equal(Color.FromArgb(248, 0, 0), swatch(0).BackColor)
             swatch(15).Editor = New Picks()
-            Click(swatch(15))
+            Harness.Raise(swatch(15), "OnClick", EventArgs.Empty)
             Assert.Equal(New Byte() {&HC, &H41}, h.Saved().Skip(&HF8020 + &H1E).Take(2))
         End Using
     End Sub

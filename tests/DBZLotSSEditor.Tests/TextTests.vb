@@ -1,27 +1,25 @@
-Imports System.Reflection
 Imports System.Text
 
 Public Class TextTests
     ' Entry 6's pointer &H9234 in bank 2 leads to &H11234: a length byte, then its name; the next name follows.
     Private Const Name = &H11234
 
-    Private Shared Function OpenName(h As Harness, pointerTable As Integer, text As String) As Control
+    Private Shared Sub OpenName(h As Harness, pointerTable As Integer, text As String)
         h.Image(pointerTable + 2 * 6) = &H34
         h.Image(pointerTable + 2 * 6 + 1) = &H92
         h.Image(Name) = CByte(text.Length)
         Encoding.ASCII.GetBytes(text & "XY").CopyTo(h.Image, Name + 1)
         h.Open()
-        Return h.Window.Tabs.TabPages.Cast(Of TabPage)().Select(Function(tab) tab.Controls(0)).
-            First(Function(page) page.Controls.Find("HexPanel1", True).Any(Function(panel) CType(panel, HexTools.HexPanel).Pointer = "&H" & pointerTable.ToString("X6")))
-    End Function
+    End Sub
 
     <Theory>
-    <InlineData(&H132D9)>
-    <InlineData(&H130A6)>
-    <InlineData(&H12EE8)>
-    Public Sub NamesShowAndSaveWithinTheirRoom(pointerTable As Integer)
+    <InlineData(GetType(Text_Items), &H132D9)>
+    <InlineData(GetType(Text_Skills), &H130A6)>
+    <InlineData(GetType(Text_Battlers), &H12EE8)>
+    Public Sub NamesShowAndSaveWithinTheirRoom(pageType As Type, pointerTable As Integer)
         Using h As New Harness()
-            Dim page = OpenName(h, pointerTable, "GOKU!")
+            OpenName(h, pointerTable, "GOKU!")
+            Dim page = h.Page(pageType)
             CType(page.Controls.Find("HexListBox1", True)(0), ListBox).SelectedIndex = 6
             Dim box = page.Controls.Find("_Text", True)(0)
             Assert.Equal("GOKU!", box.Text)
@@ -69,10 +67,9 @@ Public Class TextTests
     Public Sub HexInputRefusesOtherKeys()
         Using h As New Harness()
             Dim box = h.Page(Of Data_Items)().UseScript
-            Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim refused = Function(key As Char)
                               Dim args As New KeyPressEventArgs(key)
-                              onKeyPress.Invoke(box, {args})
+                              Harness.Raise(box, "OnKeyPress", args)
                               Return args.Handled
                           End Function
             Assert.Equal({False, False, True, True}, {"a"c, "7"c, "g"c, "-"c}.Select(refused))
