@@ -37,7 +37,7 @@ Namespace HexTools
                 Text = String.Join(" ", Hex.ReadBytes(offset, MaxLength).Select(Function(b) b.ToString("X2")))
             End If
             Reading = False
-            ShowLength()
+            ShowLength(If(FontTableUsesGlobal, Room, 0))
         End Sub
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
@@ -61,18 +61,18 @@ Namespace HexTools
                 End If
                 If DynamicLength = 1 Then Hex.Data(offset) = CByte(bytes.Count)
                 bytes.CopyTo(Hex.Data, offset + DynamicLength)
+                ShowLength(bytes.Count)
             Else
                 Dim digits = String.Concat(Text.Where(AddressOf Uri.IsHexDigit))
                 For k = 0 To Math.Min(digits.Length \ 2, MaxLength) - 1
                     Hex.Data(offset + k) = Convert.ToByte(digits.Substring(2 * k, 2), 16)
                 Next
             End If
-            ShowLength()
         End Sub
 
-        Private Sub ShowLength()
+        Private Sub ShowLength(length As Integer)
             If MaxLengthLabel AndAlso LengthLabel.Parent Is Nothing Then Parent.Controls.Add(LengthLabel)
-            LengthLabel.Text = If(FontTableUsesGlobal, Hex.Encode(Text).Count, 0) & "/" & Room
+            LengthLabel.Text = length & "/" & Room
         End Sub
     End Class
 
