@@ -7,6 +7,7 @@ Imports HexTools
 Public Class MainWindow
     Inherits Form
 
+    Private Const ImageFilter = "SNES image (*.sfc;*.smc)|*.sfc;*.smc|All files (*.*)|*.*"
     Public ReadOnly Tabs As New TabControl With {.Dock = DockStyle.Fill}
     Public ReadOnly SaveItem As New ToolStripMenuItem("&Save", Nothing, Sub() Hex.Save()) With {.Enabled = False, .ShortcutKeys = Keys.Control Or Keys.S}
     Public ReadOnly SaveAsItem As New ToolStripMenuItem("Save &As...", Nothing, AddressOf SaveAsClicked) With {.Enabled = False}
@@ -38,22 +39,26 @@ Public Class MainWindow
         Hex.Open(path)
         SaveItem.Enabled = True
         SaveAsItem.Enabled = True
-        Text = "DBZ LotSS Editor - " & IO.Path.GetFileName(path)
+        ShowFileName()
     End Sub
 
     Public Sub SaveImageAs(path As String)
         Hex.SaveAs(path)
-        Text = "DBZ LotSS Editor - " & IO.Path.GetFileName(path)
+        ShowFileName()
+    End Sub
+
+    Private Sub ShowFileName()
+        Text = "DBZ LotSS Editor - " & IO.Path.GetFileName(Hex.FilePath)
     End Sub
 
     Private Sub OpenClicked(sender As Object, e As EventArgs)
-        Using dialog As New OpenFileDialog With {.Filter = "SNES image (*.sfc;*.smc)|*.sfc;*.smc|All files (*.*)|*.*"}
+        Using dialog As New OpenFileDialog With {.Filter = ImageFilter}
             If dialog.ShowDialog(Me) = DialogResult.OK Then OpenImage(dialog.FileName)
         End Using
     End Sub
 
     Private Sub SaveAsClicked(sender As Object, e As EventArgs)
-        Using dialog As New SaveFileDialog With {.Filter = "SNES image (*.sfc;*.smc)|*.sfc;*.smc|All files (*.*)|*.*"}
+        Using dialog As New SaveFileDialog With {.Filter = ImageFilter}
             If dialog.ShowDialog(Me) = DialogResult.OK Then SaveImageAs(dialog.FileName)
         End Using
     End Sub
