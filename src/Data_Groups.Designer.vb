@@ -192,7 +192,7 @@ Partial Class Data_Groups
         HexListBoxItem6.HexOffset = Nothing
         HexListBoxItem6.Image = Nothing
         HexListBoxItem6.Strings = CType(resources.GetObject("HexListBoxItem6.Strings"), System.Collections.Specialized.StringCollection)
-        HexListBoxItem6.Text = "Earth 1 Boss B"
+        HexListBoxItem6.Text = "Earth 1 Boss A"
         HexListBoxItem6.Value = ""
         HexListBoxItem7.Color = System.Drawing.Color.Black
         HexListBoxItem7.HexOffset = Nothing

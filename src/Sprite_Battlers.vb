@@ -7,13 +7,14 @@ Public Class Sprite_Battlers
         Dim pal(9) As ColorPalette
         pal(0) = src.Palette
         For i = 1 To 9 Step 1
-            pal(i) = pal(0)
+            pal(i) = src.Palette
             ' Opaque colour whose blue rises with i; i=3 gives FF000003.
             pal(i).Entries(0) = Color.FromArgb(&HFF000000 + i)
             pal(i).Entries(1) = Color.FromArgb(&HFF0000FF - i)
             ' Palette edits take effect only when the palette is assigned back to the bitmap.
             src.Palette = pal(i)
         Next
-        Sprite.Image = Image.FromFile(filepath)
+        Sprite.Image = src
+        AddHandler Disposed, Sub() src.Dispose()
     End Sub
 End Class

@@ -62,13 +62,13 @@ Public Class PaletteTests
     End Sub
 
     <Fact>
-    Public Sub SpritePagesShowThePictureAndFeedThePortraitDropDowns()
+    Public Sub SpritePagesShowThePictureInItsEditedPaletteAndFeedThePortraitDropDowns()
         Using h As New Harness()
             h.Open()
             Dim page = h.Page(Of Sprite_Battlers)()
             h.Window.Tabs.SelectedTab = CType(page.Parent, TabPage)
             Application.DoEvents()
-            Assert.NotNull(page.Sprite.Image)
+            Assert.Equal(Color.FromArgb(&HFF000009), CType(page.Sprite.Image, Bitmap).GetPixel(0, 0))
             Assert.Equal(39, h.Page(Of Sprite_Portrait)().HexListBox1.Items.Count)
             h.Page(Of Data_Items)().HexListBox1.SelectedIndex = 0
             h.Page(Of Data_Battlers)().HexListBox1.SelectedIndex = 0
