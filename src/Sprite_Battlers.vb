@@ -6,7 +6,7 @@ Public Class Sprite_Battlers
         Dim src As New Bitmap(filepath)
         Dim pal(9) As ColorPalette
         pal(0) = src.Palette
-        For i = 1 To 9 Step 1
+        For i = 1 To 9
             pal(i) = src.Palette
             ' Opaque colour whose blue rises with i; i=3 gives FF000003.
             pal(i).Entries(0) = Color.FromArgb(&HFF000000 + i)
