@@ -1,8 +1,8 @@
+''' <summary>
+''' Sixteen two-byte swatches span &amp;H20 bytes, the step between list offsets.
+''' </summary>
 Partial Public Class Palette_Portrait
 
-    ''' <summary>
-    ''' Sixteen two-byte swatches span &amp;H20 bytes, the step between list offsets.
-    ''' </summary>
     Public Sub New()
 
         ' This call is required by the designer.
