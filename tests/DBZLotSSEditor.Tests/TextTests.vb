@@ -2,13 +2,13 @@ Imports System.Text
 
 Public Class TextTests
     ' Entry 6's pointer &H9234 in bank 2 leads to &H11234: a length byte, then its name; the next name follows.
-    Private Const Name = &H11234
+    Private Const NameOffset = &H11234
 
     Private Shared Sub OpenName(h As Harness, pointerTable As Integer, text As String)
         h.Image(pointerTable + 2 * 6) = &H34
         h.Image(pointerTable + 2 * 6 + 1) = &H92
-        h.Image(Name) = CByte(text.Length)
-        Encoding.ASCII.GetBytes(text & "XY").CopyTo(h.Image, Name + 1)
+        h.Image(NameOffset) = CByte(text.Length)
+        Encoding.ASCII.GetBytes(text & "XY").CopyTo(h.Image, NameOffset + 1)
         h.Open()
     End Sub
 
@@ -26,10 +26,10 @@ Public Class TextTests
             Assert.Equal("5/5", box.Parent.Controls.OfType(Of Label)().Single().Text)
             box.Text = "Bob"
             Assert.Equal("3/5", box.Parent.Controls.OfType(Of Label)().Single().Text)
-            Assert.Equal(Encoding.ASCII.GetBytes(ChrW(3) & "BobU!XY"), h.Saved().Skip(Name).Take(8))
+            Assert.Equal(Encoding.ASCII.GetBytes(ChrW(3) & "BobU!XY"), h.Saved().Skip(NameOffset).Take(8))
             box.Text = "Vegeta the prince"
             Assert.Equal("Veget", box.Text)
-            Assert.Equal(Encoding.ASCII.GetBytes(ChrW(5) & "VegetXY"), h.Saved().Skip(Name).Take(8))
+            Assert.Equal(Encoding.ASCII.GetBytes(ChrW(5) & "VegetXY"), h.Saved().Skip(NameOffset).Take(8))
         End Using
     End Sub
 
@@ -41,7 +41,7 @@ Public Class TextTests
             page.HexListBox1.SelectedIndex = 6
             Assert.Equal("A[05]B", page._Text.Text)
             page._Text.Text = "[07]C"
-            Assert.Equal(New Byte() {2, 7, Asc("C")}, h.Saved().Skip(Name).Take(3))
+            Assert.Equal(New Byte() {2, 7, Asc("C")}, h.Saved().Skip(NameOffset).Take(3))
         End Using
     End Sub
 
